@@ -1,6 +1,6 @@
 Public Class Form5
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        sgfile = dvmei & ":\KCAI_SDATA\" & sgzukei(i)
+        sgfile = dvmei & ":\KCAI_SDATA\" & fdmei & "\" & sgzukei(i)
         Label1.Text = sgfile
         ' Zoom fits while keeping aspect ratio.
         PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
