@@ -5,6 +5,8 @@ Public Class Form5
         ' Zoom fits while keeping aspect ratio.
         PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
         ' FromFile locks the file until the image is disposed.
+        Dim oldImage = PictureBox1.Image
         PictureBox1.Image = Image.FromFile(dvmei & ":\KCAI_SDATA\" & fdmei & "\" & sgzukei(i))
+        oldImage?.Dispose()
     End Sub
 End Class
