@@ -6,7 +6,7 @@ Public Class Form5
         PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
         ' FromFile locks the file until the image is disposed.
         Dim oldImage = PictureBox1.Image
-        PictureBox1.Image = Image.FromFile(dvmei & ":\KCAI_SDATA\" & fdmei & "\" & sgzukei(i))
+        PictureBox1.Image = Image.FromFile(sgfile)
         oldImage?.Dispose()
     End Sub
 End Class
