@@ -14,7 +14,7 @@ Public Class Form5Tests
         i = 1
         Using f As New Form5
             f.Show()
-            CType(f.Controls("Button1"), Button).PerformClick()
+            f.Button1.PerformClick()
             Assert.Equal("T:\KCAI_SDATA\zukei\b.png", f.Label1.Text)
             Assert.Equal(New Size(20, 40), f.PictureBox1.Image.Size)
             Assert.Equal(PictureBoxSizeMode.Zoom, f.PictureBox1.SizeMode)
